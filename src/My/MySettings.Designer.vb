@@ -39,4 +39,15 @@ Namespace My
             End Get
         End Property
     End Class
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")> _
+        Friend ReadOnly Property Settings() As Global.ALARM_CLOCK.My.MySettings
+            Get
+                Return Global.ALARM_CLOCK.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
