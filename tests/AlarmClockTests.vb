@@ -61,6 +61,20 @@ Public Class AlarmClockTests
             Assert.False(RingThenUntick(form, False, TimeSpan.FromSeconds(1)))
             Assert.False(RingThenUntick(form, True, TimeSpan.FromHours(1)))
             Assert.True(RingThenUntick(form, True, TimeSpan.FromSeconds(1)))
+
+            ' Once heard, the ring plays on through the rest of its second: a ring started over begins the played file anew.
+            File.Delete(PlayedFile)
+            CType(form.Controls("DTP_Time"), DateTimePicker).Value = DateTime.Now.AddSeconds(1)
+            CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = True
+            Assert.True(PumpUntil(Function() Played() > 0, 2500))
+            Dim heard As Long = 0
+            Assert.False(PumpUntil(Function()
+                                       If Played() < heard Then Return True
+                                       heard = Played()
+                                       Return False
+                                   End Function, 1000))
+            CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = False
+            PumpUntil(Function() False, 1000)
         End Using
     End Sub
 
