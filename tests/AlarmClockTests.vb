@@ -24,13 +24,20 @@ Public Class AlarmClockTests
         Return False
     End Function
 
-    ' Sets the alarm that far from now with ALARM ON as given, and pumps until the ring is heard or 2.5 s pass;
-    ' then unticks ALARM ON and pumps on for a second, so that no ring outlives the check.
+    ' Sets the alarm that far from now with ALARM ON as given, and pumps until the ring is heard or 2.5 s pass; a heard ring
+    ' must play on through the rest of its second, as one started over begins the played file anew.
+    ' Then unticks ALARM ON and pumps on for a second, so that no ring outlives the check.
     Private Shared Function RingThenUntick(ByVal form As FRM_AlarmClock, ByVal alarmOn As Boolean, ByVal fromNow As TimeSpan) As Boolean
         File.Delete(PlayedFile)
         CType(form.Controls("DTP_Time"), DateTimePicker).Value = DateTime.Now.Add(fromNow)
         CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = alarmOn
         Dim rang As Boolean = PumpUntil(Function() Played() > 0, 2500)
+        Dim heard As Long = 0
+        Assert.False(rang AndAlso PumpUntil(Function()
+                                                If Played() < heard Then Return True
+                                                heard = Played()
+                                                Return False
+                                            End Function, 1000))
         CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = False
         PumpUntil(Function() False, 1000)
         Return rang
@@ -61,20 +68,6 @@ Public Class AlarmClockTests
             Assert.False(RingThenUntick(form, False, TimeSpan.FromSeconds(1)))
             Assert.False(RingThenUntick(form, True, TimeSpan.FromHours(1)))
             Assert.True(RingThenUntick(form, True, TimeSpan.FromSeconds(1)))
-
-            ' Once heard, the ring plays on through the rest of its second: a ring started over begins the played file anew.
-            File.Delete(PlayedFile)
-            CType(form.Controls("DTP_Time"), DateTimePicker).Value = DateTime.Now.AddSeconds(1)
-            CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = True
-            Assert.True(PumpUntil(Function() Played() > 0, 2500))
-            Dim heard As Long = 0
-            Assert.False(PumpUntil(Function()
-                                       If Played() < heard Then Return True
-                                       heard = Played()
-                                       Return False
-                                   End Function, 1000))
-            CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = False
-            PumpUntil(Function() False, 1000)
         End Using
     End Sub
 
