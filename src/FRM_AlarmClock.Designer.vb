@@ -25,7 +25,7 @@ Partial Class FRM_AlarmClock
         Me.components = New System.ComponentModel.Container
         Me.LBL_CurrentTime = New System.Windows.Forms.Label
         Me.LBL_Time = New System.Windows.Forms.Label
-        Me.RBTN_SetAlarm = New System.Windows.Forms.CheckBox
+        Me.CHK_SetAlarm = New System.Windows.Forms.CheckBox
         Me.DTP_Time = New System.Windows.Forms.DateTimePicker
         Me.TIMER = New System.Windows.Forms.Timer(Me.components)
         Me.CloudDigitalClock1 = New CloudToolkitN6.CloudDigitalClock
@@ -54,18 +54,18 @@ Partial Class FRM_AlarmClock
         Me.LBL_Time.Size = New System.Drawing.Size(197, 29)
         Me.LBL_Time.TabIndex = 11
         '
-        'RBTN_SetAlarm
+        'CHK_SetAlarm
         '
-        Me.RBTN_SetAlarm.Font = New System.Drawing.Font("Segoe Condensed", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RBTN_SetAlarm.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.RBTN_SetAlarm.Location = New System.Drawing.Point(250, 220)
-        Me.RBTN_SetAlarm.Name = "RBTN_SetAlarm"
-        Me.RBTN_SetAlarm.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.RBTN_SetAlarm.Size = New System.Drawing.Size(173, 29)
-        Me.RBTN_SetAlarm.TabIndex = 12
-        Me.RBTN_SetAlarm.Text = "ALARM ON"
-        Me.RBTN_SetAlarm.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RBTN_SetAlarm.UseVisualStyleBackColor = True
+        Me.CHK_SetAlarm.Font = New System.Drawing.Font("Segoe Condensed", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CHK_SetAlarm.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.CHK_SetAlarm.Location = New System.Drawing.Point(250, 220)
+        Me.CHK_SetAlarm.Name = "CHK_SetAlarm"
+        Me.CHK_SetAlarm.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.CHK_SetAlarm.Size = New System.Drawing.Size(173, 29)
+        Me.CHK_SetAlarm.TabIndex = 12
+        Me.CHK_SetAlarm.Text = "ALARM ON"
+        Me.CHK_SetAlarm.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CHK_SetAlarm.UseVisualStyleBackColor = True
         '
         'DTP_Time
         '
@@ -127,7 +127,7 @@ Partial Class FRM_AlarmClock
         Me.Controls.Add(Me.CloudDigitalClock1)
         Me.Controls.Add(Me.LBL_CurrentTime)
         Me.Controls.Add(Me.LBL_Time)
-        Me.Controls.Add(Me.RBTN_SetAlarm)
+        Me.Controls.Add(Me.CHK_SetAlarm)
         Me.Controls.Add(Me.DTP_Time)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
@@ -139,7 +139,7 @@ Partial Class FRM_AlarmClock
     End Sub
     Friend WithEvents LBL_CurrentTime As System.Windows.Forms.Label
     Friend WithEvents LBL_Time As System.Windows.Forms.Label
-    Friend WithEvents RBTN_SetAlarm As System.Windows.Forms.CheckBox
+    Friend WithEvents CHK_SetAlarm As System.Windows.Forms.CheckBox
     Friend WithEvents DTP_Time As System.Windows.Forms.DateTimePicker
     Friend WithEvents TIMER As System.Windows.Forms.Timer
     Friend WithEvents CloudDigitalClock1 As CloudToolkitN6.CloudDigitalClock

@@ -4,7 +4,7 @@ Public Class FRM_AlarmClock
 
     Private Sub TIMER_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TIMER.Tick
         LBL_Time.Text = DateTime.Now.ToLongTimeString
-        If RBTN_SetAlarm.Checked = True Then
+        If CHK_SetAlarm.Checked = True Then
 
             ' Both sides use the long time format, so this matches only during that exact second;
             ' the ring starts once in it, and loops on until ALARM ON is unticked.

@@ -30,7 +30,7 @@ Public Class AlarmClockTests
     Private Shared Function RingThenUntick(ByVal form As FRM_AlarmClock, ByVal alarmOn As Boolean, ByVal fromNow As TimeSpan) As Boolean
         File.Delete(PlayedFile)
         CType(form.Controls("DTP_Time"), DateTimePicker).Value = DateTime.Now.Add(fromNow)
-        CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = alarmOn
+        CType(form.Controls("CHK_SetAlarm"), CheckBox).Checked = alarmOn
         Dim rang As Boolean = PumpUntil(Function() Played() > 0, 2500)
         Dim heard As Long = 0
         Assert.False(rang AndAlso PumpUntil(Function()
@@ -38,7 +38,7 @@ Public Class AlarmClockTests
                                                 heard = Played()
                                                 Return False
                                             End Function, 1000))
-        CType(form.Controls("RBTN_SetAlarm"), CheckBox).Checked = False
+        CType(form.Controls("CHK_SetAlarm"), CheckBox).Checked = False
         PumpUntil(Function() False, 1000)
         Return rang
     End Function
